@@ -80,6 +80,17 @@ Public Class CarnetTests
     End Sub
 
     <Fact>
+    Public Sub CalculeazaGivesPointsOnTheAxesTheirBearings()
+        Dim form As Form1 = Points(A, B, {"C", 1000, 1960, 98}, {"D", 1000, 2010, 100}, {"E", 1030, 2000, 100}, {"F", 970, 2000, 100})
+        form.Button1.PerformClick()
+        form.CalculeazaToolStripMenuItem.PerformClick()
+        Dim rows = form.DataGridView1.Rows
+        Assert.Equal({300.0, 100.0, 0.0, 200.0}, {rows(2).Cells(6).Value, rows(3).Cells(6).Value, rows(4).Cells(6).Value, rows(5).Cells(6).Value})
+        Assert.Equal(15.687, rows(2).Cells(1).Value, 4)
+        Assert.Equal(215.687, rows(3).Cells(1).Value, 4)
+    End Sub
+
+    <Fact>
     Public Sub SalveazaWritesTheGridWithItsHeaders()
         Dim form As Form1 = Points(A, B)
         form.CalculeazaToolStripMenuItem.PerformClick()
