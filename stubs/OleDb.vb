@@ -33,8 +33,8 @@ Namespace Global.System.Data.OleDb
 
         ' HDR=YES: the sheet's first row gives the column names.
         Public Function Fill(ByVal dataSet As DataSet) As Integer
-            Dim name As String = MiniExcel.GetSheetNames(connection.DataSource).First(Function(n) n.Equals(sheet, StringComparison.OrdinalIgnoreCase))
             Using stream As IO.Stream = IO.File.OpenRead(connection.DataSource)
+                Dim name As String = MiniExcel.GetSheetNames(stream).First(Function(n) n.Equals(sheet, StringComparison.OrdinalIgnoreCase))
                 Dim table As DataTable = MiniExcel.QueryAsDataTable(stream, True, name)
                 dataSet.Tables.Add(table)
                 Return table.Rows.Count
