@@ -6,14 +6,16 @@ Namespace Global.System.Data.OleDb
 
     Public Class OleDbConnection
         Friend ReadOnly DataSource As String
+        Friend ReadOnly HeaderRow As Boolean
 
+        ' As with the provider, the Excel settings (Excel 12.0, IMEX, HDR) count only inside Extended
+        ' Properties, and a workbook is not opened without them. HDR=YES, the default, takes the
+        ' sheet's first row as column names.
         Public Sub New(ByVal connectionString As String)
-            For Each part As String In connectionString.Split(";"c)
-                Dim pair() As String = part.Split(New Char() {"="c}, 2)
-                If pair.Length = 2 AndAlso pair(0).Trim().Equals("data source", StringComparison.OrdinalIgnoreCase) Then
-                    DataSource = pair(1).Trim()
-                End If
-            Next
+            Dim settings As New Common.DbConnectionStringBuilder With {.ConnectionString = connectionString}
+            Dim properties As New Common.DbConnectionStringBuilder With {.ConnectionString = settings("extended properties")}
+            DataSource = settings("data source")
+            HeaderRow = Not properties.ContainsKey("hdr") OrElse String.Equals(properties("hdr"), "YES", StringComparison.OrdinalIgnoreCase)
         End Sub
 
         Public Sub Close()
@@ -31,11 +33,10 @@ Namespace Global.System.Data.OleDb
             connection = selectConnection
         End Sub
 
-        ' HDR=YES: the sheet's first row gives the column names.
         Public Function Fill(ByVal dataSet As DataSet) As Integer
             Using stream As IO.Stream = IO.File.OpenRead(connection.DataSource)
                 Dim name As String = MiniExcel.GetSheetNames(stream).First(Function(n) n.Equals(sheet, StringComparison.OrdinalIgnoreCase))
-                Dim table As DataTable = MiniExcel.QueryAsDataTable(stream, True, name)
+                Dim table As DataTable = MiniExcel.QueryAsDataTable(stream, connection.HeaderRow, name)
                 dataSet.Tables.Add(table)
                 Return table.Rows.Count
             End Using
