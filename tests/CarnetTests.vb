@@ -1,9 +1,12 @@
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 Public Class CarnetTests
-    ' The form shown, with the tab of the job selected, as a user has it.
+    ' The form shown, with the tab of the job selected, as a user has it. A message box that it
+    ' shows is closed, so that a test goes on to fail rather than wait for a click.
     Friend Shared Function Shown(ByVal tab As Integer) As Form1
         Dim form As New Form1
+        Dim closer As New Timer With {.Interval = 100, .Enabled = True}
+        AddHandler closer.Tick, Sub() Application.OpenForms.Cast(Of Form).Where(Function(f) TypeOf f IsNot Form1).ToList().ForEach(Sub(f) f.Close())
         form.Show()
         form.TabControl1.SelectedIndex = tab
         Return form
