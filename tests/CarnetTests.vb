@@ -103,6 +103,8 @@ Public Class CarnetTests
         Assert.Equal({"Nr. Pct.", "Hz", "Vz", "SDist", "RefHt", "HDist", "Orientare", "Nr", "X", "Y", "Z"}, rows(0).Values)
         Assert.Equal("B", rows(2)("A"))
         Assert.Equal(form.DataGridView1.Rows(1).Cells(1).Value, rows(2)("B"), 9)
+        ' A path that cannot be written gives a message, and the program goes on.
+        form.Exportar_Excel(form.DataGridView1, IO.Path.Combine(path, "carnet.xlsx"))
     End Sub
 
     <Fact>
